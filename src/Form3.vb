@@ -104,6 +104,7 @@ Public Class Form3
     ''' </summary>
     Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         Label1.Text = "Штрафные клики: 0"
+        Timer1.Stop()
         MsgBox("Закончились штрафные клики!", MsgBoxStyle.Critical, " ")
         End
     End Sub

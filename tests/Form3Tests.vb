@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Drives Form3 as the program makes it, through My.Forms, with the clicks and ticks a user's
-''' actions raise on its controls. The endings (MsgBox then End) stop the process and are left out.
+''' actions raise on its controls. The endings (MsgBox then End) stop the process; only the eighth
+''' miss is looked into, from inside its box.
 ''' </summary>
 Public Class Form3Tests
 
@@ -59,6 +60,23 @@ Public Class Form3Tests
             Raise(form.GetChildAtPoint(New Drawing.Point(300, 400), GetChildAtPointSkip.Invisible), "OnClick")
             Assert.That(form.Label1.Text, [Is].EqualTo("Штрафные клики: " & clicksLeft))
         Next
+        ' The eighth miss opens a modal box and then ends the process: look at the countdown while
+        ' the box is open, then abort out of it before End is reached and close the box.
+        Dim countdownRuns As Boolean? = Nothing
+        Dim look As New Timer With {.Interval = 100}
+        AddHandler look.Tick, Sub()
+                                  look.Stop()
+                                  countdownRuns = form.Timer1.Enabled
+                                  Threading.Thread.CurrentThread.Abort()
+                              End Sub
+        look.Start()
+        Try
+            Raise(form.GetChildAtPoint(New Drawing.Point(300, 400), GetChildAtPointSkip.Invisible), "OnClick")
+        Catch ex As Threading.ThreadAbortException
+            Threading.Thread.ResetAbort()
+            Application.OpenForms(1).Close()
+        End Try
+        Assert.That(countdownRuns, [Is].False)
     End Sub
 
     <Test>
